@@ -1,0 +1,10 @@
+Public Class FormVzkazy
+
+    Private Sub FormVzkazy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Navigation errors are swallowed, and the form then opens empty.
+        Try
+            WebBrowser1.Navigate("http://www.tipy.example/vzkazy.html")
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class
