@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Controls, input limits and sample grid rows all come from InitializeComponent.
 ''' </summary>
-Public Class UserControl1
+Public Class Dvojtip
 
     Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class UserControl1
+Partial Class Dvojtip
     Inherits System.Windows.Forms.UserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -591,7 +591,7 @@ Partial Class UserControl1
         Me.LabelPopisKurz.Text = "Kurz"
         Me.LabelPopisKurz.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'UserControl1
+        'Dvojtip
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -601,7 +601,7 @@ Partial Class UserControl1
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.ListView1)
         Me.Controls.Add(Me.Label1)
-        Me.Name = "UserControl1"
+        Me.Name = "Dvojtip"
         Me.Size = New System.Drawing.Size(483, 249)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()

@@ -1,4 +1,4 @@
-Public Class FormVzkazy
+Public Class vzkazy
 
     Private Sub FormVzkazy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Navigation errors are swallowed, and the form then opens empty.
