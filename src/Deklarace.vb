@@ -129,6 +129,17 @@ Module Deklarace
         cervena
         zadna
     End Enum
+    ''' <summary>
+    ''' Colours a result label: a good result (zelena) light green, a bad one (cervena) red, none (zadna)
+    ''' the default.
+    ''' </summary>
+    Public Sub obarvi(ByVal vysledek As Label, ByVal jak As barva)
+        Select Case jak
+            Case barva.zelena : vysledek.BackColor = Color.LightGreen
+            Case barva.cervena : vysledek.BackColor = Color.LightCoral
+            Case Else : vysledek.ResetBackColor()
+        End Select
+    End Sub
     Public Structure kurzy1
         Public _1 As Single
         Public _0 As Single

@@ -68,6 +68,18 @@ Namespace My
                 Me("PosledniSpusteni") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property FormVzkazy_Location() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("FormVzkazy_Location"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("FormVzkazy_Location") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,3 @@
+Public Class FormTiket
+    Inherits Form
+End Class

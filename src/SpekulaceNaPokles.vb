@@ -1,0 +1,7 @@
+Public Class SpekulaceNaPokles
+    Inherits UserControl
+
+    Public Sub New()
+        Name = "SpekulaceNaPokles"
+    End Sub
+End Class

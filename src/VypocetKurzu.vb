@@ -1,0 +1,7 @@
+Public Class VypocetKurzu
+    Inherits UserControl
+
+    Public Sub New()
+        Name = "VypocetKurzu"
+    End Sub
+End Class

@@ -1,0 +1,7 @@
+Public Class inverzniKurz
+    Inherits UserControl
+
+    Public Sub New()
+        Name = "inverzniKurz"
+    End Sub
+End Class
