@@ -1,5 +1,12 @@
 Public Class vzkazy
 
+    Public Sub New()
+        InitializeComponent()
+        ' Not top-level, so that FormHlavni's FlowLayoutPanel1 can hold it, and shown there at once.
+        TopLevel = False
+        Visible = True
+    End Sub
+
     Private Sub FormVzkazy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Navigation errors are swallowed, and the form then opens empty.
         Try

@@ -26,4 +26,10 @@ Public Class StartTests
     Public Sub OtherVersionGivesAnUpdate()
         Assert.True(Zjisti("1.50 1203").aktualizaceJe)
     End Sub
+
+    <Fact>
+    Public Sub ClosingStoresTodayForTheNextStart()
+        ad.PosledniSPusteniDnesniDatum()
+        Assert.Equal(Today, New Aktualizace1().posledniSpusteni)
+    End Sub
 End Class

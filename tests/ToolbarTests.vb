@@ -1,0 +1,16 @@
+Public Class ToolbarTests
+
+    <Fact>
+    Public Sub EachItemShowsItsPanelAndTakesItOutAgain()
+        Using f As New FormHlavni
+            For Each item As ToolStripItem In {f.ToolStripNaPokles, f.ToolStripNaVzestup, f.ToolStripVypocetKurzu, f.ToolStripPrumernyKurz,
+                                               f.ToolStripDvojtip, f.ToolStripPrevodKurzu, f.ToolStripMoneyline, f.ToolStripInverzniKurzy,
+                                               f.ToolStripSurebet, f.ToolStripValueBet, f.ToolStripVzkazy}
+                item.PerformClick()
+                Assert.Equal(1, f.FlowLayoutPanel1.Controls.Count)
+                item.PerformClick()
+                Assert.Empty(f.FlowLayoutPanel1.Controls)
+            Next
+        End Using
+    End Sub
+End Class
