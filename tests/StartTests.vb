@@ -10,6 +10,7 @@ Public Class StartTests
         File.WriteAllText(naWWW, text)
         Dim ad As New Ad1 With {.VerzeJakaMaByt = "1.43", .SouborSVerzi = Path.Combine(Path.GetTempPath(), "verzeSa-test.txt"), .souborNaWWW = New Uri(naWWW).AbsoluteUri}
         ad.zjistiAktualizaci()
+        File.Delete(naWWW)
         Assert.False(File.Exists(ad.SouborSVerzi))
         Return ad
     End Function
