@@ -17,6 +17,9 @@ Partial Class Moneyline1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
@@ -25,8 +28,8 @@ Partial Class Moneyline1
         Me.LabelPopisMoneyline = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.LabelKurz = New System.Windows.Forms.Label
-        Me.LabelSance = New System.Windows.Forms.Label
         Me.LabelPopisKurz = New System.Windows.Forms.Label
+        Me.LabelSance = New System.Windows.Forms.Label
         Me.LabelPopisSance = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -54,13 +57,6 @@ Partial Class Moneyline1
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.Text = "Zadání"
         '
-        'LabelPopisMoneyline
-        '
-        Me.LabelPopisMoneyline.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisMoneyline.Name = "LabelPopisMoneyline"
-        Me.LabelPopisMoneyline.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisMoneyline.Text = "Moneyline"
-        '
         'NumericMoneyline
         '
         Me.NumericMoneyline.Location = New System.Drawing.Point(146, 16)
@@ -70,6 +66,13 @@ Partial Class Moneyline1
         Me.NumericMoneyline.Size = New System.Drawing.Size(80, 20)
         Me.NumericMoneyline.TabIndex = 1
         Me.NumericMoneyline.Value = New Decimal(New Integer() {150, 0, 0, 0})
+        '
+        'LabelPopisMoneyline
+        '
+        Me.LabelPopisMoneyline.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisMoneyline.Name = "LabelPopisMoneyline"
+        Me.LabelPopisMoneyline.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisMoneyline.Text = "Moneyline"
         '
         'GroupBox2
         '
@@ -83,13 +86,6 @@ Partial Class Moneyline1
         Me.GroupBox2.TabIndex = 2
         Me.GroupBox2.Text = "Výsledek"
         '
-        'LabelPopisKurz
-        '
-        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisKurz.Name = "LabelPopisKurz"
-        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisKurz.Text = "Desetinný kurz"
-        '
         'LabelKurz
         '
         Me.LabelKurz.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -98,12 +94,12 @@ Partial Class Moneyline1
         Me.LabelKurz.Size = New System.Drawing.Size(80, 21)
         Me.LabelKurz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPopisSance
+        'LabelPopisKurz
         '
-        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 46)
-        Me.LabelPopisSance.Name = "LabelPopisSance"
-        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisSance.Text = "Šance %"
+        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisKurz.Name = "LabelPopisKurz"
+        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisKurz.Text = "Desetinný kurz"
         '
         'LabelSance
         '
@@ -112,6 +108,13 @@ Partial Class Moneyline1
         Me.LabelSance.Name = "LabelSance"
         Me.LabelSance.Size = New System.Drawing.Size(80, 21)
         Me.LabelSance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LabelPopisSance
+        '
+        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 46)
+        Me.LabelPopisSance.Name = "LabelPopisSance"
+        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisSance.Text = "Šance %"
         '
         'Moneyline1
         '
@@ -136,8 +139,8 @@ Partial Class Moneyline1
     Friend WithEvents LabelPopisMoneyline As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelKurz As System.Windows.Forms.Label
-    Friend WithEvents LabelSance As System.Windows.Forms.Label
     Friend WithEvents LabelPopisKurz As System.Windows.Forms.Label
+    Friend WithEvents LabelSance As System.Windows.Forms.Label
     Friend WithEvents LabelPopisSance As System.Windows.Forms.Label
 
 End Class

@@ -17,6 +17,9 @@ Partial Class PrevodKurzu
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
@@ -25,10 +28,10 @@ Partial Class PrevodKurzu
         Me.LabelPopisKurz = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.LabelZlomek = New System.Windows.Forms.Label
-        Me.LabelAmericky = New System.Windows.Forms.Label
-        Me.LabelSance = New System.Windows.Forms.Label
         Me.LabelPopisZlomek = New System.Windows.Forms.Label
+        Me.LabelAmericky = New System.Windows.Forms.Label
         Me.LabelPopisAmericky = New System.Windows.Forms.Label
+        Me.LabelSance = New System.Windows.Forms.Label
         Me.LabelPopisSance = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -56,13 +59,6 @@ Partial Class PrevodKurzu
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.Text = "Zadání"
         '
-        'LabelPopisKurz
-        '
-        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisKurz.Name = "LabelPopisKurz"
-        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisKurz.Text = "Desetinný kurz"
-        '
         'NumericKurz
         '
         Me.NumericKurz.DecimalPlaces = 2
@@ -74,6 +70,13 @@ Partial Class PrevodKurzu
         Me.NumericKurz.Size = New System.Drawing.Size(80, 20)
         Me.NumericKurz.TabIndex = 1
         Me.NumericKurz.Value = New Decimal(New Integer() {250, 0, 0, 131072})
+        '
+        'LabelPopisKurz
+        '
+        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisKurz.Name = "LabelPopisKurz"
+        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisKurz.Text = "Desetinný kurz"
         '
         'GroupBox2
         '
@@ -89,13 +92,6 @@ Partial Class PrevodKurzu
         Me.GroupBox2.TabIndex = 2
         Me.GroupBox2.Text = "Výsledek"
         '
-        'LabelPopisZlomek
-        '
-        Me.LabelPopisZlomek.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisZlomek.Name = "LabelPopisZlomek"
-        Me.LabelPopisZlomek.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisZlomek.Text = "Britský kurz (zlomek)"
-        '
         'LabelZlomek
         '
         Me.LabelZlomek.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -104,12 +100,12 @@ Partial Class PrevodKurzu
         Me.LabelZlomek.Size = New System.Drawing.Size(80, 21)
         Me.LabelZlomek.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPopisAmericky
+        'LabelPopisZlomek
         '
-        Me.LabelPopisAmericky.Location = New System.Drawing.Point(6, 46)
-        Me.LabelPopisAmericky.Name = "LabelPopisAmericky"
-        Me.LabelPopisAmericky.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisAmericky.Text = "Americký kurz"
+        Me.LabelPopisZlomek.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisZlomek.Name = "LabelPopisZlomek"
+        Me.LabelPopisZlomek.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisZlomek.Text = "Britský kurz (zlomek)"
         '
         'LabelAmericky
         '
@@ -119,12 +115,12 @@ Partial Class PrevodKurzu
         Me.LabelAmericky.Size = New System.Drawing.Size(80, 21)
         Me.LabelAmericky.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPopisSance
+        'LabelPopisAmericky
         '
-        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 73)
-        Me.LabelPopisSance.Name = "LabelPopisSance"
-        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisSance.Text = "Šance %"
+        Me.LabelPopisAmericky.Location = New System.Drawing.Point(6, 46)
+        Me.LabelPopisAmericky.Name = "LabelPopisAmericky"
+        Me.LabelPopisAmericky.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisAmericky.Text = "Americký kurz"
         '
         'LabelSance
         '
@@ -133,6 +129,13 @@ Partial Class PrevodKurzu
         Me.LabelSance.Name = "LabelSance"
         Me.LabelSance.Size = New System.Drawing.Size(80, 21)
         Me.LabelSance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LabelPopisSance
+        '
+        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 73)
+        Me.LabelPopisSance.Name = "LabelPopisSance"
+        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisSance.Text = "Šance %"
         '
         'PrevodKurzu
         '
@@ -157,10 +160,10 @@ Partial Class PrevodKurzu
     Friend WithEvents LabelPopisKurz As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelZlomek As System.Windows.Forms.Label
-    Friend WithEvents LabelAmericky As System.Windows.Forms.Label
-    Friend WithEvents LabelSance As System.Windows.Forms.Label
     Friend WithEvents LabelPopisZlomek As System.Windows.Forms.Label
+    Friend WithEvents LabelAmericky As System.Windows.Forms.Label
     Friend WithEvents LabelPopisAmericky As System.Windows.Forms.Label
+    Friend WithEvents LabelSance As System.Windows.Forms.Label
     Friend WithEvents LabelPopisSance As System.Windows.Forms.Label
 
 End Class

@@ -17,6 +17,9 @@ Partial Class SpekulaceNaPokles
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
@@ -40,7 +43,9 @@ Partial Class SpekulaceNaPokles
         CType(Me.NumericKurz1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericKurz2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        'Title
+        '
+        'Label1
+        '
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
         Me.Label1.Image = My.Resources.Resources.pozadi1
@@ -49,90 +54,144 @@ Partial Class SpekulaceNaPokles
         Me.Label1.Size = New System.Drawing.Size(242, 26)
         Me.Label1.Text = "Spekulace na pokles"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        'Inputs
-        Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label2, Me.NumericVklad, Me.Label3, Me.NumericKurz1, Me.Label4, Me.NumericKurz2})
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.NumericVklad)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.NumericKurz1)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.NumericKurz2)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 30)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(236, 96)
         Me.GroupBox1.TabIndex = 1
         Me.GroupBox1.Text = "Zadání"
+        '
+        'Label2
+        '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(6, 21)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Vklad"
+        '
+        'NumericVklad
+        '
         Me.NumericVklad.DecimalPlaces = 2
         Me.NumericVklad.Location = New System.Drawing.Point(146, 18)
-        Me.NumericVklad.Maximum = 999999D
-        Me.NumericVklad.Minimum = 0.01D
+        Me.NumericVklad.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NumericVklad.Minimum = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericVklad.Name = "NumericVklad"
         Me.NumericVklad.Size = New System.Drawing.Size(82, 20)
         Me.NumericVklad.TabIndex = 0
         Me.NumericVklad.ThousandsSeparator = True
-        Me.NumericVklad.Value = 100D
+        Me.NumericVklad.Value = New Decimal(New Integer() {100, 0, 0, 0})
+        '
+        'Label3
+        '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(6, 47)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "Kurz sázky"
+        '
+        'NumericKurz1
+        '
         Me.NumericKurz1.DecimalPlaces = 2
-        Me.NumericKurz1.Increment = 0.02D
+        Me.NumericKurz1.Increment = New Decimal(New Integer() {2, 0, 0, 131072})
         Me.NumericKurz1.Location = New System.Drawing.Point(146, 44)
-        Me.NumericKurz1.Maximum = 1000D
-        Me.NumericKurz1.Minimum = 1.01D
+        Me.NumericKurz1.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericKurz1.Minimum = New Decimal(New Integer() {101, 0, 0, 131072})
         Me.NumericKurz1.Name = "NumericKurz1"
         Me.NumericKurz1.Size = New System.Drawing.Size(82, 20)
         Me.NumericKurz1.TabIndex = 1
-        Me.NumericKurz1.Value = 3D
+        Me.NumericKurz1.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        '
+        'Label4
+        '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(6, 73)
         Me.Label4.Name = "Label4"
         Me.Label4.Text = "Kurz protisázky"
+        '
+        'NumericKurz2
+        '
         Me.NumericKurz2.DecimalPlaces = 2
-        Me.NumericKurz2.Increment = 0.02D
+        Me.NumericKurz2.Increment = New Decimal(New Integer() {2, 0, 0, 131072})
         Me.NumericKurz2.Location = New System.Drawing.Point(146, 70)
-        Me.NumericKurz2.Maximum = 1000D
-        Me.NumericKurz2.Minimum = 1.01D
+        Me.NumericKurz2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumericKurz2.Minimum = New Decimal(New Integer() {101, 0, 0, 131072})
         Me.NumericKurz2.Name = "NumericKurz2"
         Me.NumericKurz2.Size = New System.Drawing.Size(82, 20)
         Me.NumericKurz2.TabIndex = 2
-        Me.NumericKurz2.Value = 2D
-        'Results
-        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label5, Me.LabelVklad2, Me.Label6, Me.LabelVysledek, Me.Label7, Me.LabelKurz})
+        Me.NumericKurz2.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.Label5)
+        Me.GroupBox2.Controls.Add(Me.LabelVklad2)
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.Controls.Add(Me.LabelVysledek)
+        Me.GroupBox2.Controls.Add(Me.Label7)
+        Me.GroupBox2.Controls.Add(Me.LabelKurz)
         Me.GroupBox2.Location = New System.Drawing.Point(3, 130)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(236, 96)
         Me.GroupBox2.TabIndex = 2
         Me.GroupBox2.Text = "Výsledek"
+        '
+        'Label5
+        '
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(6, 21)
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "Vklad na protisázku"
+        '
+        'LabelVklad2
+        '
         Me.LabelVklad2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabelVklad2.Location = New System.Drawing.Point(146, 18)
         Me.LabelVklad2.Name = "LabelVklad2"
         Me.LabelVklad2.Size = New System.Drawing.Size(82, 20)
         Me.LabelVklad2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label6
+        '
         Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(6, 47)
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "Zisk / ztráta"
+        '
+        'LabelVysledek
+        '
         Me.LabelVysledek.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabelVysledek.Location = New System.Drawing.Point(146, 44)
         Me.LabelVysledek.Name = "LabelVysledek"
         Me.LabelVysledek.Size = New System.Drawing.Size(82, 20)
         Me.LabelVysledek.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label7
+        '
         Me.Label7.AutoSize = True
         Me.Label7.Location = New System.Drawing.Point(6, 73)
         Me.Label7.Name = "Label7"
         Me.Label7.Text = "Kurz bez ztráty"
+        '
+        'LabelKurz
+        '
         Me.LabelKurz.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabelKurz.Location = New System.Drawing.Point(146, 70)
         Me.LabelKurz.Name = "LabelKurz"
         Me.LabelKurz.Size = New System.Drawing.Size(82, 20)
         Me.LabelKurz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
         'SpekulaceNaPokles
+        '
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox2, Me.GroupBox1, Me.Label1})
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Label1)
         Me.Name = "SpekulaceNaPokles"
         Me.Size = New System.Drawing.Size(246, 232)
         Me.GroupBox1.ResumeLayout(False)

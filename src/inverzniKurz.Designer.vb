@@ -17,6 +17,9 @@ Partial Class inverzniKurz
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
@@ -25,10 +28,10 @@ Partial Class inverzniKurz
         Me.LabelPopisKurz = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.LabelOpacnyKurz = New System.Windows.Forms.Label
-        Me.LabelSance = New System.Windows.Forms.Label
-        Me.LabelSanceOpacna = New System.Windows.Forms.Label
         Me.LabelPopisOpacnyKurz = New System.Windows.Forms.Label
+        Me.LabelSance = New System.Windows.Forms.Label
         Me.LabelPopisSance = New System.Windows.Forms.Label
+        Me.LabelSanceOpacna = New System.Windows.Forms.Label
         Me.LabelPopisSanceOpacna = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -56,13 +59,6 @@ Partial Class inverzniKurz
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.Text = "Zadání"
         '
-        'LabelPopisKurz
-        '
-        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisKurz.Name = "LabelPopisKurz"
-        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisKurz.Text = "Kurz"
-        '
         'NumericKurz
         '
         Me.NumericKurz.DecimalPlaces = 2
@@ -74,6 +70,13 @@ Partial Class inverzniKurz
         Me.NumericKurz.Size = New System.Drawing.Size(80, 20)
         Me.NumericKurz.TabIndex = 1
         Me.NumericKurz.Value = New Decimal(New Integer() {125, 0, 0, 131072})
+        '
+        'LabelPopisKurz
+        '
+        Me.LabelPopisKurz.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisKurz.Name = "LabelPopisKurz"
+        Me.LabelPopisKurz.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisKurz.Text = "Kurz"
         '
         'GroupBox2
         '
@@ -89,13 +92,6 @@ Partial Class inverzniKurz
         Me.GroupBox2.TabIndex = 2
         Me.GroupBox2.Text = "Výsledek"
         '
-        'LabelPopisOpacnyKurz
-        '
-        Me.LabelPopisOpacnyKurz.Location = New System.Drawing.Point(6, 19)
-        Me.LabelPopisOpacnyKurz.Name = "LabelPopisOpacnyKurz"
-        Me.LabelPopisOpacnyKurz.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisOpacnyKurz.Text = "Férový opačný kurz"
-        '
         'LabelOpacnyKurz
         '
         Me.LabelOpacnyKurz.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -104,12 +100,12 @@ Partial Class inverzniKurz
         Me.LabelOpacnyKurz.Size = New System.Drawing.Size(80, 21)
         Me.LabelOpacnyKurz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPopisSance
+        'LabelPopisOpacnyKurz
         '
-        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 46)
-        Me.LabelPopisSance.Name = "LabelPopisSance"
-        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisSance.Text = "Šance %"
+        Me.LabelPopisOpacnyKurz.Location = New System.Drawing.Point(6, 19)
+        Me.LabelPopisOpacnyKurz.Name = "LabelPopisOpacnyKurz"
+        Me.LabelPopisOpacnyKurz.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisOpacnyKurz.Text = "Férový opačný kurz"
         '
         'LabelSance
         '
@@ -119,12 +115,12 @@ Partial Class inverzniKurz
         Me.LabelSance.Size = New System.Drawing.Size(80, 21)
         Me.LabelSance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPopisSanceOpacna
+        'LabelPopisSance
         '
-        Me.LabelPopisSanceOpacna.Location = New System.Drawing.Point(6, 73)
-        Me.LabelPopisSanceOpacna.Name = "LabelPopisSanceOpacna"
-        Me.LabelPopisSanceOpacna.Size = New System.Drawing.Size(130, 15)
-        Me.LabelPopisSanceOpacna.Text = "Šance opačného %"
+        Me.LabelPopisSance.Location = New System.Drawing.Point(6, 46)
+        Me.LabelPopisSance.Name = "LabelPopisSance"
+        Me.LabelPopisSance.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisSance.Text = "Šance %"
         '
         'LabelSanceOpacna
         '
@@ -133,6 +129,13 @@ Partial Class inverzniKurz
         Me.LabelSanceOpacna.Name = "LabelSanceOpacna"
         Me.LabelSanceOpacna.Size = New System.Drawing.Size(80, 21)
         Me.LabelSanceOpacna.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LabelPopisSanceOpacna
+        '
+        Me.LabelPopisSanceOpacna.Location = New System.Drawing.Point(6, 73)
+        Me.LabelPopisSanceOpacna.Name = "LabelPopisSanceOpacna"
+        Me.LabelPopisSanceOpacna.Size = New System.Drawing.Size(130, 15)
+        Me.LabelPopisSanceOpacna.Text = "Šance opačného %"
         '
         'inverzniKurz
         '
@@ -157,10 +160,10 @@ Partial Class inverzniKurz
     Friend WithEvents LabelPopisKurz As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelOpacnyKurz As System.Windows.Forms.Label
-    Friend WithEvents LabelSance As System.Windows.Forms.Label
-    Friend WithEvents LabelSanceOpacna As System.Windows.Forms.Label
     Friend WithEvents LabelPopisOpacnyKurz As System.Windows.Forms.Label
+    Friend WithEvents LabelSance As System.Windows.Forms.Label
     Friend WithEvents LabelPopisSance As System.Windows.Forms.Label
+    Friend WithEvents LabelSanceOpacna As System.Windows.Forms.Label
     Friend WithEvents LabelPopisSanceOpacna As System.Windows.Forms.Label
 
 End Class
