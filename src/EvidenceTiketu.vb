@@ -11,11 +11,28 @@ Public Class EvidenceTiketu
     End Sub
 
     ''' <summary>
+    ''' The empty ticket at the table's end that the next ticket is typed into: the grid has no new-row
+    ''' line of its own, because Mono's throws when a ticket is typed into it.
+    ''' </summary>
+    Private prazdny As DataRow
+
+    ''' <summary>
     ''' Bound here, not in InitializeComponent: the module creates this control before dataTiketu.
     ''' </summary>
     Private Sub Navaz()
         DataGridView1.DataSource = dataTiketu
         DataGridView1.Columns("ID").ReadOnly = True
+        ' Opened again, the control still has its empty ticket; the save drops it.
+        If prazdny Is Nothing OrElse prazdny.RowState = DataRowState.Detached Then PridejPrazdny()
+    End Sub
+
+    Private Sub PridejPrazdny()
+        prazdny = dataTiketu.NewRow()
+        dataTiketu.Rows.Add(prazdny)
+    End Sub
+
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        If CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row Is prazdny Then PridejPrazdny()
     End Sub
 
     ''' <summary>
@@ -38,17 +55,12 @@ Public Class EvidenceTiketu
 
     Private Sub ToolStripUlozit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripUlozit.Click
         DataGridView1.EndEdit()
-        ' The grid's row for new tickets, left untouched, is dropped rather than saved empty.
-        If DataGridView1.CurrentRow IsNot Nothing AndAlso DataGridView1.CurrentRow.IsNewRow Then
-            BindingContext(dataTiketu).CancelCurrentEdit()
-        Else
-            BindingContext(dataTiketu).EndCurrentEdit()
-        End If
+        BindingContext(dataTiketu).EndCurrentEdit()
         ' Unbound while saving: Mono's grid adds empty rows of its own when the table changes.
         DataGridView1.DataSource = Nothing
         ' UlozTabulku writes each row to the slot of its ID. Deleted rows go, and the rest are numbered
-        ' from 1 in ID order, because a new grid row that was abandoned still used up an ID and would
-        ' leave a gap (an empty record, which NactiTabulku reads as ID 0).
+        ' from 1 in ID order, because the dropped empty tickets used up IDs and would leave a gap
+        ' (an empty record, which NactiTabulku reads as ID 0).
         dataTiketu.AcceptChanges()
         Dim cislo As Integer = 0
         For Each tiket As DSarkarDataSet.TabulkaTiketRow In dataTiketu.Select("", "ID")
@@ -56,7 +68,7 @@ Public Class EvidenceTiketu
             For Each sloupec As DataColumn In dataTiketu.Columns
                 If tiket.IsNull(sloupec) Then tiket(sloupec) = sloupec.DefaultValue
             Next
-            ' A row with neither event nor stake is one the grid started (Mono's does so on a click).
+            ' A row with neither event nor stake is an empty ticket left for the next one.
             If tiket.Událost = "" AndAlso tiket.Vklad = 0 Then
                 tiket.Delete()
                 Continue For

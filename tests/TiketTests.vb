@@ -3,14 +3,22 @@ Public Class TiketTests
     Private Shared ReadOnly soubor As String = Path.Combine(Application.StartupPath, "tikety.dat")
 
     ''' <summary>
-    ''' Adds a ticket as the grid does: a new row with the column defaults, then the typed values.
+    ''' Adds a ticket with the column defaults and the given values. With a grid, the event is typed
+    ''' into its last row, the empty ticket, as the user does, and the rest is set on that ticket.
     ''' </summary>
-    Private Shared Sub Pridej(ByVal udalost As String, ByVal kurz As Single, ByVal vklad As Single, ByVal vyhra As Boolean, ByVal prohra As Boolean, Optional ByVal poznamka As String = "")
+    Private Shared Sub Pridej(ByVal udalost As String, ByVal kurz As Single, ByVal vklad As Single, ByVal vyhra As Boolean, ByVal prohra As Boolean, Optional ByVal poznamka As String = "", Optional ByVal mrizka As DataGridView = Nothing)
         Dim tiket As DSarkarDataSet.TabulkaTiketRow = dataTiketu.NewTabulkaTiketRow()
+        If mrizka IsNot Nothing Then
+            mrizka.CurrentCell = mrizka.Rows(mrizka.Rows.Count - 1).Cells("Událost")
+            mrizka.BeginEdit(True)
+            mrizka.EditingControl.Text = udalost
+            mrizka.EndEdit()
+            tiket = CType(mrizka.CurrentRow.DataBoundItem, Data.DataRowView).Row
+        End If
         tiket.Událost = udalost : tiket.Celkový_kurz = kurz : tiket.Vklad = vklad
         tiket.Výhra = vyhra : tiket.Prohra = prohra : tiket.Datum_hry = New Date(2024, 5, 18)
         If poznamka <> "" Then tiket.Sázkovka = "Kurzař" : tiket.Poznámka = poznamka : tiket.Tip = "1" : tiket.Soutěž = "Česká liga" : tiket.Skóre = "2:1"
-        dataTiketu.Rows.Add(tiket)
+        If mrizka Is Nothing Then dataTiketu.Rows.Add(tiket)
     End Sub
 
     <Fact>
@@ -20,10 +28,12 @@ Public Class TiketTests
             Using f As New Form, evidence As New EvidenceTiketu
                 f.Controls.Add(evidence)
                 f.Show()
-                Pridej("Plzeň – Brno", 2.5, 100, True, False, "Čtvrtý gól, řízený")
-                Pridej("Baník – Slavia", 1.8, 50, False, True, "Žádný")
-                Pridej("Zlín – Jihlava", 3, 20, False, False)
+                Pridej("Plzeň – Brno", 2.5, 100, True, False, "Čtvrtý gól, řízený", evidence.DataGridView1)
+                Pridej("Baník – Slavia", 1.8, 50, False, True, "Žádný", evidence.DataGridView1)
+                Pridej("Zlín – Jihlava", 3, 20, False, False, , evidence.DataGridView1)
                 evidence.ToolStripUlozit.PerformClick()
+                ' The saved tickets and one empty ticket below them.
+                Assert.Equal({"Plzeň – Brno", "Baník – Slavia", "Zlín – Jihlava", ""}, System.Linq.Enumerable.Select(System.Linq.Enumerable.Cast(Of DataGridViewRow)(evidence.DataGridView1.Rows), Function(r) r.Cells("Událost").Value.ToString()))
                 dataTiketu.Clear()
                 evidence.Nacti()
             End Using
@@ -49,12 +59,16 @@ Public Class TiketTests
     Public Sub ReportListsTheTickets()
         Pridej("Plzeň – Brno", 2.5, 100, True, False)
         Pridej("Baník – Slavia", 1.8, 50, False, True)
+        ' The empty ticket that the ticket record keeps to type into is not listed.
+        dataTiketu.Rows.Add(dataTiketu.NewRow())
         Try
             Using report As New Form_Report
                 report.Show()
                 Dim mrizka = System.Linq.Enumerable.OfType(Of DataGridView)(report.ReportViewer1.Controls).Single()
                 Assert.Equal(2, mrizka.Rows.Count)
                 Assert.Equal("Baník – Slavia", mrizka.Rows(1).Cells("Událost").Value)
+                ' The ticket record's grid, on the table's own view, still shows the empty ticket.
+                Assert.Equal(3, dataTiketu.DefaultView.Count)
                 Assert.Equal(15, mrizka.Columns.Count)
                 report.Close()
             End Using
