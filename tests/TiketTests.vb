@@ -7,8 +7,10 @@ Public Class TiketTests
     ''' into its last row, the empty ticket, as the user does, and the rest is set on that ticket.
     ''' </summary>
     Private Shared Sub Pridej(ByVal udalost As String, ByVal kurz As Single, ByVal vklad As Single, ByVal vyhra As Boolean, ByVal prohra As Boolean, Optional ByVal poznamka As String = "", Optional ByVal mrizka As DataGridView = Nothing)
-        Dim tiket As DSarkarDataSet.TabulkaTiketRow = dataTiketu.NewTabulkaTiketRow()
-        If mrizka IsNot Nothing Then
+        Dim tiket As DSarkarDataSet.TabulkaTiketRow
+        If mrizka Is Nothing Then
+            tiket = dataTiketu.NewTabulkaTiketRow()
+        Else
             mrizka.CurrentCell = mrizka.Rows(mrizka.Rows.Count - 1).Cells("Událost")
             mrizka.BeginEdit(True)
             mrizka.EditingControl.Text = udalost
