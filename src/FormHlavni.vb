@@ -96,9 +96,11 @@ Public Class FormHlavni
         If tlacitko.Checked = False Then
             For Each i In FlowLayoutPanel1.Controls
                 ' Removal matches on Name, so text must equal the control's Name, or unchecking
-                ' leaves the panel shown. When unchecking, zobr is not used.
-                If i.Name = text Then FlowLayoutPanel1.Controls.Remove(i)
+                ' leaves the panel shown. A removed panel is disposed, so its window handles go with it.
+                If i.Name = text Then FlowLayoutPanel1.Controls.Remove(i) : i.Dispose()
             Next
+            ' When unchecking, zobr is not shown, so it is disposed too: it may already hold window handles.
+            zobr.Dispose()
         Else
             ' Each check adds a fresh instance, so zobr must be a Control.
             FlowLayoutPanel1.Controls.Add(zobr)

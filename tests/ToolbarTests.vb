@@ -8,9 +8,14 @@ Public Class ToolbarTests
                                                f.ToolStripSurebet, f.ToolStripValueBet, f.ToolStripVzkazy}
                 item.PerformClick()
                 Assert.Equal(1, f.FlowLayoutPanel1.Controls.Count)
+                Dim panel As Control = f.FlowLayoutPanel1.Controls(0)
                 item.PerformClick()
                 Assert.Empty(f.FlowLayoutPanel1.Controls)
+                Assert.True(panel.IsDisposed)
             Next
+            Dim unused As New vzkazy
+            f.zobrazovani(unused, "vzkazy", f.ToolStripVzkazy)
+            Assert.True(unused.IsDisposed)
         End Using
     End Sub
 End Class
