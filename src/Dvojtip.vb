@@ -7,7 +7,7 @@ Public Class Dvojtip
 
     End Sub
 
-    Private Sub UserControl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Dvojtip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Prepocitej(sender, e)
     End Sub
 

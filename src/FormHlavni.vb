@@ -80,7 +80,7 @@ Public Class FormHlavni
         AboutBox1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuNaVzestup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripNaVzestup.Click
+    Private Sub ToolStripNaVzestup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripNaVzestup.Click
         Dim a As New spekulaceNaVzestup
         zobrazovani(a, "spekulaceNaVzestup", sender)
 
@@ -116,7 +116,7 @@ Public Class FormHlavni
         zobrazovani(i, "Moneyline1", sender)
     End Sub
 
-    Private Sub InverzníKurzyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripInverzniKurzy.Click
+    Private Sub ToolStripInverzniKurzy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripInverzniKurzy.Click
         Dim i As New inverzniKurz
         zobrazovani(i, "inverzniKurz", sender)
     End Sub

@@ -7,7 +7,7 @@ Public Class vzkazy
         Visible = True
     End Sub
 
-    Private Sub FormVzkazy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub vzkazy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Navigation errors are swallowed, and the form then opens empty.
         Try
             WebBrowser1.Navigate("http://www.tipy.example/vzkazy.html")
