@@ -47,12 +47,12 @@ Module Deklarace
             _sazkovka = CStr(zaznam.Item("Sázkovka"))
             ' ToString turns DBNull into an empty string for these text columns; the other columns
             ' throw on DBNull.
-            _poznamka = CStr(zaznam.Item("Poznámka").ToString)
-            _tip = CStr(zaznam.Item("Tip").ToString)
+            _poznamka = zaznam.Item("Poznámka").ToString
+            _tip = zaznam.Item("Tip").ToString
             _vyhra = CBool(zaznam.Item("Výhra"))
             _prohra = CBool(zaznam.Item("Prohra"))
-            _soutez = CStr(zaznam.Item("Soutěž").ToString)
-            _skore = CStr(zaznam.Item("Skóre").ToString)
+            _soutez = zaznam.Item("Soutěž").ToString
+            _skore = zaznam.Item("Skóre").ToString
             _moznaVyhra = CSng(zaznam.Item("Možná výhra"))
             _datumHry = CDate(zaznam.Item("Datum hry"))
 

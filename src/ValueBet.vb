@@ -14,7 +14,7 @@ Public Class ValueBet
         LabelHodnota.Text = Format(hodnota * 100, "0.00")
         LabelZisk.Text = Format(NumericVklad.Value * hodnota, "0.00")
 
-        Dim jak As barva = IIf(hodnota > 0, barva.zelena, barva.cervena)
+        Dim jak As barva = If(hodnota > 0, barva.zelena, barva.cervena)
         obarvi(LabelHodnota, jak)
         obarvi(LabelZisk, jak)
     End Sub

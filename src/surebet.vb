@@ -25,7 +25,7 @@ Public Class surebet
         LabelZisk.Text = Format(vklad / _sinSoucetVsech - vklad, "0.00")
         LabelZiskProcent.Text = Format(100 * (1 / _sinSoucetVsech - 1), "0.00")
 
-        Dim jak As barva = IIf(_sinSoucetVsech < 1, barva.zelena, barva.cervena)
+        Dim jak As barva = If(_sinSoucetVsech < 1, barva.zelena, barva.cervena)
         obarvi(LabelSoucet, jak)
         obarvi(LabelZisk, jak)
         obarvi(LabelZiskProcent, jak)
