@@ -35,7 +35,7 @@ Public Class TiketTests
                 Pridej("Zlín – Jihlava", 3, 20, False, False, , evidence.DataGridView1)
                 evidence.ToolStripUlozit.PerformClick()
                 ' The saved tickets and one empty ticket below them.
-                Assert.Equal({"Plzeň – Brno", "Baník – Slavia", "Zlín – Jihlava", ""}, System.Linq.Enumerable.Select(System.Linq.Enumerable.Cast(Of DataGridViewRow)(evidence.DataGridView1.Rows), Function(r) r.Cells("Událost").Value.ToString()))
+                Assert.Equal({"Plzeň – Brno", "Baník – Slavia", "Zlín – Jihlava", ""}, evidence.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Událost").Value.ToString()))
                 dataTiketu.Clear()
                 evidence.Nacti()
             End Using
@@ -66,7 +66,7 @@ Public Class TiketTests
         Try
             Using report As New Form_Report
                 report.Show()
-                Dim mrizka = System.Linq.Enumerable.OfType(Of DataGridView)(report.ReportViewer1.Controls).Single()
+                Dim mrizka = report.ReportViewer1.Controls.OfType(Of DataGridView)().Single()
                 Assert.Equal(2, mrizka.Rows.Count)
                 Assert.Equal("Baník – Slavia", mrizka.Rows(1).Cells("Událost").Value)
                 ' The ticket record's grid, on the table's own view, still shows the empty ticket.
